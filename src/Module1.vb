@@ -1,0 +1,9 @@
+Module Module1
+
+    Sub Main()
+        ' WaitToComplete blocks here, so the process cannot exit mid-clip.
+        My.Computer.Audio.Play(My.Resources.LocalizedStrings.GetResourceBytes(), Microsoft.VisualBasic.AudioPlayMode.WaitToComplete)
+    End Sub
+
+
+End Module
